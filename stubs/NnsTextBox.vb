@@ -1,5 +1,6 @@
 ' Stand-in for the maker's NnsTextBox control library, which no registry serves:
-' a TextBox holding the settings the form's designer code gives it.
+' a TextBox holding the settings the form's designer code gives it, and keeping the three
+' that the form's reachable boxes ask for: NnsMaxByte, NnsSelAll and NnsNextFocus.
 Namespace NnsTextBox
     Public Class NnsTextBox
         Inherits System.Windows.Forms.TextBox
@@ -34,5 +35,48 @@ Namespace NnsTextBox
         Public Property NnsNextFocus As Boolean
         Public Property NnsSelAll As Boolean
         Public Property Nnsﾏｲﾅｽ As Boolean
+
+        Private Shared ReadOnly ShiftJis As System.Text.Encoding = System.Text.Encoding.GetEncoding(932)
+        Private previousText As String = ""
+
+        ' Keeps the text within NnsMaxByte Shift_JIS bytes: of what was just typed or pasted,
+        ' only the part that fits stays, and the text around it is kept.
+        Protected Overrides Sub OnTextChanged(ByVal e As System.EventArgs)
+            Dim newText As String = Me.Text
+            If Me.NnsMaxByte > 0 AndAlso ShiftJis.GetByteCount(newText) > Me.NnsMaxByte Then
+                Dim head As Integer = 0
+                Do While head < previousText.Length AndAlso head < newText.Length AndAlso previousText(head) = newText(head)
+                    head += 1
+                Loop
+                Dim tail As Integer = 0
+                Do While tail < previousText.Length - head AndAlso tail < newText.Length - head AndAlso
+                        previousText(previousText.Length - 1 - tail) = newText(newText.Length - 1 - tail)
+                    tail += 1
+                Loop
+                Dim inserted As String = newText.Substring(head, newText.Length - head - tail)
+                Dim kept As String = previousText.Substring(0, head) & previousText.Substring(previousText.Length - tail)
+                Do While inserted.Length > 0 AndAlso ShiftJis.GetByteCount(kept & inserted) > Me.NnsMaxByte
+                    inserted = inserted.Substring(0, inserted.Length - 1)
+                Loop
+                previousText = newText.Substring(0, head) & inserted & newText.Substring(newText.Length - tail)
+                Me.Text = previousText
+                Me.SelectionStart = head + inserted.Length
+                Return
+            End If
+            previousText = newText
+            MyBase.OnTextChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnEnter(ByVal e As System.EventArgs)
+            MyBase.OnEnter(e)
+            If Me.NnsSelAll Then Me.SelectAll()
+        End Sub
+
+        Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
+            If keyData = System.Windows.Forms.Keys.Enter AndAlso Me.NnsNextFocus Then
+                Return Me.Parent.SelectNextControl(Me, True, True, True, True)
+            End If
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
     End Class
 End Namespace

@@ -1,5 +1,4 @@
-Imports System.Windows.Forms
-Imports Xunit
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class ScreenTests
     <Fact>
