@@ -53,13 +53,13 @@ Namespace NnsTextBox
                         previousText(previousText.Length - 1 - tail) = newText(newText.Length - 1 - tail)
                     tail += 1
                 Loop
+                Dim before As String = newText.Substring(0, head)
+                Dim after As String = newText.Substring(newText.Length - tail)
                 Dim inserted As String = newText.Substring(head, newText.Length - head - tail)
-                Dim kept As String = previousText.Substring(0, head) & previousText.Substring(previousText.Length - tail)
-                Do While inserted.Length > 0 AndAlso ShiftJis.GetByteCount(kept & inserted) > Me.NnsMaxByte
+                Do While inserted.Length > 0 AndAlso ShiftJis.GetByteCount(before & inserted & after) > Me.NnsMaxByte
                     inserted = inserted.Substring(0, inserted.Length - 1)
                 Loop
-                previousText = newText.Substring(0, head) & inserted & newText.Substring(newText.Length - tail)
-                Me.Text = previousText
+                Me.Text = before & inserted & after
                 Me.SelectionStart = head + inserted.Length
                 Return
             End If
