@@ -27,9 +27,6 @@ Public Structure XmlData
 End Structure
 
 Module Program
-    ''' <summary>TabIndex between 11 and 13 in the item rows' sequences.</summary>
-    Public Const C_F確定 As Integer = 12
-
     Sub Main()
         Application.Run(New FrmH1266MT_変更())
     End Sub

@@ -453,7 +453,7 @@ Partial Class FrmH1266MT_変更
         Me.lblM08.Location = New System.Drawing.Point(4, 339)
         Me.lblM08.Name = "lblM08"
         Me.lblM08.Size = New System.Drawing.Size(88, 16)
-        Me.lblM08.TabIndex = C_F確定
+        Me.lblM08.TabIndex = 12
         Me.lblM08.Tag = "0"
         Me.lblM08.Text = "名称 :"
         Me.lblM08.TextAlign = System.Drawing.ContentAlignment.MiddleRight
