@@ -1161,8 +1161,8 @@ Partial Class FrmH1266MT_変更
         Me.txtName.NnsExitCheck = True
         Me.txtName.NnsFormat = ""
         Me.txtName.NnsMaxByte = 50
-        Me.txtName.NnsMaxValue = CType(99999999, Long)
-        Me.txtName.NnsMinValue = CType(0, Long)
+        Me.txtName.NnsMaxValue = 99999999
+        Me.txtName.NnsMinValue = 0
         Me.txtName.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Standard
         Me.txtName.NnsMsg = ""
         Me.txtName.NnsNextFocus = True
@@ -1185,8 +1185,8 @@ Partial Class FrmH1266MT_変更
         Me.txtSyubetu_Nm.NnsExitCheck = True
         Me.txtSyubetu_Nm.NnsFormat = ""
         Me.txtSyubetu_Nm.NnsMaxByte = 10
-        Me.txtSyubetu_Nm.NnsMaxValue = CType(99999999, Long)
-        Me.txtSyubetu_Nm.NnsMinValue = CType(0, Long)
+        Me.txtSyubetu_Nm.NnsMaxValue = 99999999
+        Me.txtSyubetu_Nm.NnsMinValue = 0
         Me.txtSyubetu_Nm.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Standard
         Me.txtSyubetu_Nm.NnsMsg = ""
         Me.txtSyubetu_Nm.NnsNextFocus = True
@@ -1208,8 +1208,8 @@ Partial Class FrmH1266MT_変更
         Me.TxtC21.NnsExitCheck = True
         Me.TxtC21.NnsFormat = ""
         Me.TxtC21.NnsMaxByte = 3
-        Me.TxtC21.NnsMaxValue = CType(999, Long)
-        Me.TxtC21.NnsMinValue = CType(0, Long)
+        Me.TxtC21.NnsMaxValue = 999
+        Me.TxtC21.NnsMinValue = 0
         Me.TxtC21.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Numeric
         Me.TxtC21.NnsMsg = ""
         Me.TxtC21.NnsNextFocus = True
@@ -1234,8 +1234,8 @@ Partial Class FrmH1266MT_変更
         Me.TxtC22.NnsExitCheck = True
         Me.TxtC22.NnsFormat = ""
         Me.TxtC22.NnsMaxByte = 3
-        Me.TxtC22.NnsMaxValue = CType(999, Long)
-        Me.TxtC22.NnsMinValue = CType(0, Long)
+        Me.TxtC22.NnsMaxValue = 999
+        Me.TxtC22.NnsMinValue = 0
         Me.TxtC22.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Numeric
         Me.TxtC22.NnsMsg = ""
         Me.TxtC22.NnsNextFocus = True
@@ -1260,8 +1260,8 @@ Partial Class FrmH1266MT_変更
         Me.TxtC24.NnsExitCheck = True
         Me.TxtC24.NnsFormat = ""
         Me.TxtC24.NnsMaxByte = 3
-        Me.TxtC24.NnsMaxValue = CType(999, Long)
-        Me.TxtC24.NnsMinValue = CType(0, Long)
+        Me.TxtC24.NnsMaxValue = 999
+        Me.TxtC24.NnsMinValue = 0
         Me.TxtC24.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Numeric
         Me.TxtC24.NnsMsg = ""
         Me.TxtC24.NnsNextFocus = True
