@@ -125,16 +125,16 @@ Partial Class FrmH1266MT_変更
         Me.ChkT29.UseVisualStyleBackColor = True
         Me.ChkT29.Visible = False
         '
-        'CheckBox28
+        'ChkM28
         '
-        Me.CheckBox28.AutoSize = True
-        Me.CheckBox28.Location = New System.Drawing.Point(456, 341)
-        Me.CheckBox28.Name = "CheckBox28"
-        Me.CheckBox28.Size = New System.Drawing.Size(15, 14)
-        Me.CheckBox28.TabIndex = 87
-        Me.CheckBox28.Tag = "0"
-        Me.CheckBox28.UseVisualStyleBackColor = True
-        Me.CheckBox28.Visible = False
+        Me.ChkM28.AutoSize = True
+        Me.ChkM28.Location = New System.Drawing.Point(456, 341)
+        Me.ChkM28.Name = "ChkM28"
+        Me.ChkM28.Size = New System.Drawing.Size(15, 14)
+        Me.ChkM28.TabIndex = 87
+        Me.ChkM28.Tag = "0"
+        Me.ChkM28.UseVisualStyleBackColor = True
+        Me.ChkM28.Visible = False
         '
         'ChkT28
         '

@@ -8,7 +8,7 @@ Public Class ScreenTests
             Assert.True(form.Controls.Contains(form.CntHP))
             Assert.True(form.Controls.Contains(form.CntFP))
             For row = 1 To 80
-                Dim names = {"lblM", "ChkT", "TxtC", If(row = 28, "CheckBox", "ChkM")}
+                Dim names = {"lblM", "ChkT", "TxtC", "ChkM"}
                 For Each name In names
                     Dim control = form.Controls(name & row.ToString("00"))
                     Assert.Equal(row >= 2 AndAlso row <= 5, control.Visible)
